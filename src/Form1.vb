@@ -1,0 +1,129 @@
+Public Class Form1
+
+    Public PalBoxes(15, 15) As PictureBox
+
+    Private C1 As System.Drawing.Color
+    Private C2 As System.Drawing.Color
+
+#Region "Initialization"
+
+    Private Sub ChangePaletteColors(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs)
+        Dim CurBox As PictureBox = CType(sender, PictureBox)
+        If e.Button = Windows.Forms.MouseButtons.Left Then
+            C1 = CurBox.BackColor
+        End If
+        If e.Button = Windows.Forms.MouseButtons.Right Then
+            C2 = CurBox.BackColor
+        End If
+    End Sub
+
+    Private Sub b_LoadPalFile_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles LoadPalButton.Click
+        OpenPalDialog.Filter = "Palette Files (*.pal)|*.pal"
+        OpenPalDialog.ShowDialog()
+        If Not OpenPalDialog.FileName = String.Empty Then
+            PaletteImporter.ImportPaletteFromPALFile(OpenPalDialog.FileName)
+        End If
+        OpenPalDialog.FileName = String.Empty
+    End Sub
+
+    Private Sub MakePaletteBoxes()
+        'Make all 256 squares in the palette
+        Dim xx, yy As Integer
+        For xx = 0 To 15
+            For yy = 0 To 15
+                PalBoxes(xx, yy) = New PictureBox
+                PalBoxes(xx, yy).Parent = Me.PalettePanel2
+                PalBoxes(xx, yy).Width = 8
+                PalBoxes(xx, yy).Height = 8
+                PalBoxes(xx, yy).Left = xx * 8
+                PalBoxes(xx, yy).Top = yy * 8
+                PalBoxes(xx, yy).Cursor = Cursors.Cross
+                AddHandler PalBoxes(xx, yy).Click, AddressOf ChangePaletteColors
+            Next
+        Next
+    End Sub
+
+    Private Sub Form1_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        MakePaletteBoxes()
+    End Sub
+
+    Private Sub ShowSpriteWorkshop(ByVal sender As System.Object, ByVal e As System.EventArgs)
+        AppContext.Forms.SpriteWorkshop.Visible = True
+    End Sub
+
+    Private Sub V_Scroller_Scroll(ByVal sender As System.Object, ByVal e As System.Windows.Forms.ScrollEventArgs) Handles PreviewScroller.Scroll
+        Me.PreviewBox.Top = 15 - Me.PreviewScroller.Value
+    End Sub
+
+
+#End Region
+
+#Region "File Menu Strip"
+
+    Public Sub SetPreviewerSize(ByVal dps As PreviewMode)
+        Select Case dps
+            Case PreviewMode.Tiles1By1
+                Me.PreviewBox.Height = 717
+                Me.PreviewBox.Width = 452
+                Me.PreviewScroller.Visible = True
+            Case PreviewMode.Tiles1By3
+                Me.PreviewBox.Height = 317
+                Me.PreviewBox.Width = 452
+                Me.PreviewScroller.Visible = False
+            Case PreviewMode.Tiles1By4
+                Me.PreviewScroller.Visible = True
+                Me.PreviewBox.Height = 1024
+                Me.PreviewBox.Width = 256
+            Case PreviewMode.Tiles2By3
+                Me.PreviewBox.Height = 317
+                Me.PreviewBox.Width = 317
+                Me.PreviewScroller.Visible = False
+            Case PreviewMode.Tiles3By4
+                Me.PreviewBox.Width = 256
+                Me.PreviewBox.Height = 64
+                Me.PreviewScroller.Visible = False
+        End Select
+    End Sub
+
+    Private Sub SaveDatAsMToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SaveDatAsMenuItem2.Click
+        Me.SavePalDialog.Filter = "Bitmaps (*.bmp)|*.bmp"
+        Me.SavePalDialog.ShowDialog()
+        If Not Me.SavePalDialog.FileName = String.Empty Then
+            Previewer.Export2PopDat(SavePalDialog.FileName)
+        End If
+        Me.SavePalDialog.FileName = String.Empty
+    End Sub
+
+    Private Sub SaveAsPopTBDatToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SaveAsPopTbDatMenuItem2.Click
+        Me.SavePalDialog.Filter = "PopTB Dat Files (*.dat)|*.dat"
+        Me.SavePalDialog.ShowDialog()
+        If Not Me.SavePalDialog.FileName = String.Empty Then
+            Previewer.Export2PopTBDat(SavePalDialog.FileName)
+        End If
+        Me.SavePalDialog.FileName = String.Empty
+    End Sub
+
+    Private Sub ImportBitmapToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ImportBitmapMenuItem.Click
+        Me.OpenPalDialog.Filter = "Bitmaps (*.bmp)|*.bmp"
+        Me.OpenPalDialog.ShowDialog()
+        If Not Me.OpenPalDialog.FileName = String.Empty Then
+            Previewer.Import2BPPBitmap(OpenPalDialog.FileName)
+        End If
+        Me.OpenPalDialog.FileName = String.Empty
+    End Sub
+
+    Private Sub ShowPreviewToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ShowPreviewMenuItem2.Click
+        AppContext.Forms.SpriteWorkshop.Visible = True
+    End Sub
+
+    Private Sub ExitToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ExitMenuItem2.Click
+        End
+    End Sub
+
+    Private Sub AboutToolStripMenuItem1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles AboutMenuItem2.Click
+        AppContext.Forms.AboutBox.Visible = True
+    End Sub
+
+#End Region
+
+End Class
