@@ -124,6 +124,10 @@ Public Class Form1
         AppContext.Forms.AboutBox.Visible = True
     End Sub
 
+    Private Sub HowToToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles HowToMenuItem2.Click
+        AppContext.Forms.Instr.Visible = True
+    End Sub
+
 #End Region
 
 End Class

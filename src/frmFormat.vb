@@ -35,18 +35,18 @@ Public Class frmFormat
     End Sub
 
     Private Sub BrowseButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BrowseButton.Click
-        Workshpfrm.OpenFileDiag.Filter = "Bitmaps|*.bmp"
-        Workshpfrm.OpenFileDiag.ShowDialog()
+        Workshpfrm.OpenPalDialog.Filter = "Bitmaps|*.bmp"
+        Workshpfrm.OpenPalDialog.ShowDialog()
 
         ' The dialog result is not read, so an empty file name is what marks a cancel.
-        If Not Workshpfrm.OpenFileDiag.FileName = String.Empty Then
+        If Not Workshpfrm.OpenPalDialog.FileName = String.Empty Then
             ' Both text boxes must hold whole numbers, or CInt throws.
-            Previewer.ImportAs_320_X_200x(Workshpfrm.OpenFileDiag.FileName, _
+            Previewer.ImportAs_320_X_200x(Workshpfrm.OpenPalDialog.FileName, _
                                 CInt(WidthTextBox.Text), _
                                 CInt(HeightTextBox.Text))
         End If
         ' Cleared so a later cancel does not import this file again.
-        Workshpfrm.OpenFileDiag.FileName = String.Empty
+        Workshpfrm.OpenPalDialog.FileName = String.Empty
         ' Hidden rather than closed, so the chosen preset and sizes remain for the next use.
         Me.Visible = False
     End Sub

@@ -1,0 +1,51 @@
+Public Class PreviewerTests
+
+    ''' <summary>
+    ''' A 2x2 bitmap file: a palette grey, a colour the palette lacks (nearest grey 40), the blue of
+    ''' both 200 and 201 (the lower wins), and another grey.
+    ''' </summary>
+    Private Shared Function TestBitmapFile() As String
+        Dim FileName As String = IO.Path.GetTempFileName()
+        Using Picture As New Bitmap(2, 2)
+            Picture.SetPixel(0, 0, Color.FromArgb(7, 7, 7))
+            Picture.SetPixel(1, 0, Color.FromArgb(30, 40, 50))
+            Picture.SetPixel(0, 1, Color.FromArgb(0, 0, 255))
+            Picture.SetPixel(1, 1, Color.FromArgb(250, 250, 250))
+            Picture.Save(FileName, Imaging.ImageFormat.Bmp)
+        End Using
+        Return FileName
+    End Function
+
+    <Fact>
+    Public Sub MenuImportKeepsTheFileSizeAndFormatImportTakesTheTypedSize()
+        Workshpfrm.Show()
+        Previewer.Import2BPPBitmap(TestBitmapFile())
+        Assert.Equal(New Size(2, 2), Workshpfrm.PreviewBox.BackgroundImage.Size)
+        Previewer.ImportAs_320_X_200x(TestBitmapFile(), 5, 3)
+        Assert.Equal(New Size(5, 3), Workshpfrm.PreviewBox.BackgroundImage.Size)
+    End Sub
+
+    <Fact>
+    Public Sub PopTBDatHoldsTheNearestIndicesInRowOrder()
+        PaletteTests.LoadTestPalette(4)
+        Previewer.Import2BPPBitmap(TestBitmapFile())
+        Dim FileName As String = IO.Path.GetTempFileName()
+        Previewer.Export2PopTBDat(FileName)
+        Assert.Equal(New Byte() {7, 40, 200, 250}, IO.File.ReadAllBytes(FileName))
+    End Sub
+
+    <Fact>
+    Public Sub PopDatIsAn8BitBitmapInThePalettesColours()
+        PaletteTests.LoadTestPalette(4)
+        Previewer.Import2BPPBitmap(TestBitmapFile())
+        Dim FileName As String = IO.Path.GetTempFileName()
+        Previewer.Export2PopDat(FileName)
+        Using Saved As New Bitmap(FileName)
+            Assert.Equal(Imaging.PixelFormat.Format8bppIndexed, Saved.PixelFormat)
+            Assert.Equal(Color.FromArgb(40, 40, 40).ToArgb(), Saved.GetPixel(1, 0).ToArgb())
+            Assert.Equal(Color.FromArgb(0, 0, 255).ToArgb(), Saved.GetPixel(0, 1).ToArgb())
+            Assert.Equal(PaletteTests.TestColour(17).ToArgb(), Saved.Palette.Entries(17).ToArgb())
+        End Using
+    End Sub
+
+End Class
