@@ -70,13 +70,14 @@ Public Module Previewer
         For y As Integer = 0 To WorkImage.Height - 1
             For x As Integer = 0 To W - 1
                 Dim Pixel As Color = WorkImage.GetPixel(x, y)
-                Dim Best As Integer = Integer.MaxValue
+                Dim BestDistance As Integer = Integer.MaxValue
                 For i As Integer = 0 To 255
                     Dim R As Integer = CInt(Pixel.R) - Palette(i).R
                     Dim G As Integer = CInt(Pixel.G) - Palette(i).G
                     Dim B As Integer = CInt(Pixel.B) - Palette(i).B
-                    If R * R + G * G + B * B < Best Then
-                        Best = R * R + G * G + B * B
+                    Dim Distance As Integer = R * R + G * G + B * B
+                    If Distance < BestDistance Then
+                        BestDistance = Distance
                         Indices(y * W + x) = CByte(i)
                     End If
                 Next

@@ -16,6 +16,13 @@ Public Class PreviewerTests
         Return FileName
     End Function
 
+    ''' <summary>Loads the test palette, imports the test bitmap, and returns a file name to save to.</summary>
+    Private Shared Function ImportTestBitmapAgainstTestPalette() As String
+        PaletteTests.LoadTestPalette(4)
+        Previewer.Import2BPPBitmap(TestBitmapFile())
+        Return IO.Path.GetTempFileName()
+    End Function
+
     <Fact>
     Public Sub MenuImportKeepsTheFileSizeAndFormatImportTakesTheTypedSize()
         Workshpfrm.Show()
@@ -27,18 +34,14 @@ Public Class PreviewerTests
 
     <Fact>
     Public Sub PopTBDatHoldsTheNearestIndicesInRowOrder()
-        PaletteTests.LoadTestPalette(4)
-        Previewer.Import2BPPBitmap(TestBitmapFile())
-        Dim FileName As String = IO.Path.GetTempFileName()
+        Dim FileName As String = ImportTestBitmapAgainstTestPalette()
         Previewer.Export2PopTBDat(FileName)
         Assert.Equal(New Byte() {7, 40, 200, 250}, IO.File.ReadAllBytes(FileName))
     End Sub
 
     <Fact>
     Public Sub PopDatIsAn8BitBitmapInThePalettesColours()
-        PaletteTests.LoadTestPalette(4)
-        Previewer.Import2BPPBitmap(TestBitmapFile())
-        Dim FileName As String = IO.Path.GetTempFileName()
+        Dim FileName As String = ImportTestBitmapAgainstTestPalette()
         Previewer.Export2PopDat(FileName)
         Using Saved As New Bitmap(FileName)
             Assert.Equal(Imaging.PixelFormat.Format8bppIndexed, Saved.PixelFormat)
