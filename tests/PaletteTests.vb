@@ -18,6 +18,7 @@ Public Class PaletteTests
         IO.File.WriteAllBytes(FileName, PalBytes)
         Workshpfrm.Show()
         PaletteImporter.ImportPaletteFromPALFile(FileName)
+        IO.File.Delete(FileName)
     End Sub
 
     <Theory>

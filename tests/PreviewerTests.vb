@@ -1,10 +1,10 @@
 Public Class PreviewerTests
 
     ''' <summary>
-    ''' A 2x2 bitmap file: a palette grey, a colour the palette lacks (nearest grey 40), the blue of
-    ''' both 200 and 201 (the lower wins), and another grey.
+    ''' Writes a 2x2 bitmap file, imports it with the given call and deletes it: a palette grey, a colour
+    ''' the palette lacks (nearest grey 40), the blue of both 200 and 201 (the lower wins), and another grey.
     ''' </summary>
-    Private Shared Function TestBitmapFile() As String
+    Private Shared Sub ImportTestBitmap(ByVal Import As Action(Of String))
         Dim FileName As String = IO.Path.GetTempFileName()
         Using Picture As New Bitmap(2, 2)
             Picture.SetPixel(0, 0, Color.FromArgb(7, 7, 7))
@@ -13,22 +13,23 @@ Public Class PreviewerTests
             Picture.SetPixel(1, 1, Color.FromArgb(250, 250, 250))
             Picture.Save(FileName, Imaging.ImageFormat.Bmp)
         End Using
-        Return FileName
-    End Function
+        Import(FileName)
+        IO.File.Delete(FileName)
+    End Sub
 
     ''' <summary>Loads the test palette, imports the test bitmap, and returns a file name to save to.</summary>
     Private Shared Function ImportTestBitmapAgainstTestPalette() As String
         PaletteTests.LoadTestPalette(4)
-        Previewer.Import2BPPBitmap(TestBitmapFile())
+        ImportTestBitmap(AddressOf Previewer.Import2BPPBitmap)
         Return IO.Path.GetTempFileName()
     End Function
 
     <Fact>
     Public Sub MenuImportKeepsTheFileSizeAndFormatImportTakesTheTypedSize()
         Workshpfrm.Show()
-        Previewer.Import2BPPBitmap(TestBitmapFile())
+        ImportTestBitmap(AddressOf Previewer.Import2BPPBitmap)
         Assert.Equal(New Size(2, 2), Workshpfrm.PreviewBox.BackgroundImage.Size)
-        Previewer.ImportAs_320_X_200x(TestBitmapFile(), 5, 3)
+        ImportTestBitmap(Sub(FileName) Previewer.ImportAs_320_X_200x(FileName, 5, 3))
         Assert.Equal(New Size(5, 3), Workshpfrm.PreviewBox.BackgroundImage.Size)
     End Sub
 
@@ -37,6 +38,7 @@ Public Class PreviewerTests
         Dim FileName As String = ImportTestBitmapAgainstTestPalette()
         Previewer.Export2PopTBDat(FileName)
         Assert.Equal(New Byte() {7, 40, 200, 250}, IO.File.ReadAllBytes(FileName))
+        IO.File.Delete(FileName)
     End Sub
 
     <Fact>
@@ -49,6 +51,7 @@ Public Class PreviewerTests
             Assert.Equal(Color.FromArgb(0, 0, 255).ToArgb(), Saved.GetPixel(0, 1).ToArgb())
             Assert.Equal(PaletteTests.TestColour(17).ToArgb(), Saved.Palette.Entries(17).ToArgb())
         End Using
+        IO.File.Delete(FileName)
     End Sub
 
 End Class
