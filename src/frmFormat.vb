@@ -40,10 +40,15 @@ Public Class frmFormat
 
         ' The dialog result is not read, so an empty file name is what marks a cancel.
         If Not Workshpfrm.OpenPalDialog.FileName = String.Empty Then
-            ' Both text boxes must hold whole numbers, or CInt throws.
-            Previewer.ImportAs_320_X_200x(Workshpfrm.OpenPalDialog.FileName, _
-                                CInt(WidthTextBox.Text), _
-                                CInt(HeightTextBox.Text))
+            ' Both text boxes must hold numbers above 0, or nothing is imported.
+            If IsNumeric(WidthTextBox.Text) AndAlso IsNumeric(HeightTextBox.Text) _
+                    AndAlso CInt(WidthTextBox.Text) > 0 AndAlso CInt(HeightTextBox.Text) > 0 Then
+                Previewer.ImportAs_320_X_200x(Workshpfrm.OpenPalDialog.FileName, _
+                                    CInt(WidthTextBox.Text), _
+                                    CInt(HeightTextBox.Text))
+            Else
+                MsgBox("The width and height must be numbers above 0.")
+            End If
         End If
         ' Cleared so a later cancel does not import this file again.
         Workshpfrm.OpenPalDialog.FileName = String.Empty

@@ -24,12 +24,33 @@ Public Class PreviewerTests
         Return IO.Path.GetTempFileName()
     End Function
 
+    ''' <summary>Picks the file for the Format window's Open File and clicks it, closing each dialog that opens.</summary>
+    Private Shared Sub OpenInFormat(ByVal FileName As String)
+        Workshpfrm.OpenPalDialog.FileName = FileName
+        Using Closer As New Windows.Forms.Timer With {.Interval = 300}
+            AddHandler Closer.Tick, Sub()
+                                        For Each Open As Windows.Forms.Form In Windows.Forms.Application.OpenForms
+                                            If Open.Modal Then Open.Close() : Exit For
+                                        Next
+                                    End Sub
+            Closer.Start()
+            AppContext.Forms.SpriteWorkshop.Show()
+            AppContext.Forms.SpriteWorkshop.BrowseButton.PerformClick()
+        End Using
+    End Sub
+
     <Fact>
-    Public Sub MenuImportKeepsTheFileSizeAndFormatImportTakesTheTypedSize()
+    Public Sub MenuImportKeepsTheFileSizeAndFormatImportTakesTheTypedSizeAndNoneWhenBlank()
         Workshpfrm.Show()
         ImportTestBitmap(AddressOf Previewer.Import2BPPBitmap)
         Assert.Equal(New Size(2, 2), Workshpfrm.PreviewBox.BackgroundImage.Size)
-        ImportTestBitmap(Sub(FileName) Previewer.ImportAs_320_X_200x(FileName, 5, 3))
+        Dim Format As frmFormat = AppContext.Forms.SpriteWorkshop
+        Format.WidthTextBox.Text = "5"
+        Format.HeightTextBox.Text = "3"
+        ImportTestBitmap(AddressOf OpenInFormat)
+        Assert.Equal(New Size(5, 3), Workshpfrm.PreviewBox.BackgroundImage.Size)
+        Format.WidthTextBox.Text = ""
+        ImportTestBitmap(AddressOf OpenInFormat)
         Assert.Equal(New Size(5, 3), Workshpfrm.PreviewBox.BackgroundImage.Size)
     End Sub
 
