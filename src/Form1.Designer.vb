@@ -22,41 +22,41 @@ Partial Class Form1
     'Do not modify it using the code editor.
     <System.Diagnostics.DebuggerStepThrough()> _
     Private Sub InitializeComponent()
-        Me.PalettePanel2 = New System.Windows.Forms.Panel()
+        Me.PalettePanel = New System.Windows.Forms.Panel()
         Me.LoadPalButton = New System.Windows.Forms.Button()
         Me.OpenPalDialog = New System.Windows.Forms.OpenFileDialog()
-        Me.PaletteGroupBox2 = New System.Windows.Forms.GroupBox()
+        Me.PaletteGroupBox = New System.Windows.Forms.GroupBox()
         Me.PreviewBox = New System.Windows.Forms.PictureBox()
         Me.SavePalDialog = New System.Windows.Forms.SaveFileDialog()
-        Me.PreviewGroupBox2 = New System.Windows.Forms.GroupBox()
+        Me.PreviewGroupBox = New System.Windows.Forms.GroupBox()
         Me.PreviewScroller = New System.Windows.Forms.VScrollBar()
         Me.MainMenu = New System.Windows.Forms.MenuStrip()
         Me.FileMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.ImportBitmapMenuItem = New System.Windows.Forms.ToolStripMenuItem()
-        Me.ShowPreviewMenuItem2 = New System.Windows.Forms.ToolStripMenuItem()
+        Me.ShowPreviewMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.ImportSeparator = New System.Windows.Forms.ToolStripSeparator()
-        Me.SaveAsPopTbDatMenuItem2 = New System.Windows.Forms.ToolStripMenuItem()
+        Me.SaveAsPopTbDatMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.SaveSeparator = New System.Windows.Forms.ToolStripSeparator()
-        Me.SaveDatAsMenuItem2 = New System.Windows.Forms.ToolStripMenuItem()
+        Me.SaveDatAsMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.ExitSeparator = New System.Windows.Forms.ToolStripSeparator()
-        Me.ExitMenuItem2 = New System.Windows.Forms.ToolStripMenuItem()
-        Me.HelpMenuItem2 = New System.Windows.Forms.ToolStripMenuItem()
-        Me.HowToMenuItem2 = New System.Windows.Forms.ToolStripMenuItem()
+        Me.ExitMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.HelpMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.HowToMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.HelpSeparator = New System.Windows.Forms.ToolStripSeparator()
-        Me.AboutMenuItem2 = New System.Windows.Forms.ToolStripMenuItem()
-        Me.PaletteGroupBox2.SuspendLayout()
+        Me.AboutMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.PaletteGroupBox.SuspendLayout()
         CType(Me.PreviewBox, System.ComponentModel.ISupportInitialize).BeginInit()
-        Me.PreviewGroupBox2.SuspendLayout()
+        Me.PreviewGroupBox.SuspendLayout()
         Me.MainMenu.SuspendLayout()
         Me.SuspendLayout()
         '
-        'PalettePanel2
+        'PalettePanel
         '
-        Me.PalettePanel2.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
-        Me.PalettePanel2.Location = New System.Drawing.Point(6, 21)
-        Me.PalettePanel2.Name = "PalettePanel2"
-        Me.PalettePanel2.Size = New System.Drawing.Size(178, 175)
-        Me.PalettePanel2.TabIndex = 2
+        Me.PalettePanel.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
+        Me.PalettePanel.Location = New System.Drawing.Point(6, 21)
+        Me.PalettePanel.Name = "PalettePanel"
+        Me.PalettePanel.Size = New System.Drawing.Size(178, 175)
+        Me.PalettePanel.TabIndex = 2
         '
         'LoadPalButton
         '
@@ -71,16 +71,16 @@ Partial Class Form1
         '
         Me.OpenPalDialog.Filter = "Pallette Files (*.pal)|*.pal"
         '
-        'PaletteGroupBox2
+        'PaletteGroupBox
         '
-        Me.PaletteGroupBox2.Controls.Add(Me.LoadPalButton)
-        Me.PaletteGroupBox2.Controls.Add(Me.PalettePanel2)
-        Me.PaletteGroupBox2.Location = New System.Drawing.Point(12, 31)
-        Me.PaletteGroupBox2.Name = "PaletteGroupBox2"
-        Me.PaletteGroupBox2.Size = New System.Drawing.Size(201, 229)
-        Me.PaletteGroupBox2.TabIndex = 5
-        Me.PaletteGroupBox2.TabStop = False
-        Me.PaletteGroupBox2.Text = "Palette:"
+        Me.PaletteGroupBox.Controls.Add(Me.LoadPalButton)
+        Me.PaletteGroupBox.Controls.Add(Me.PalettePanel)
+        Me.PaletteGroupBox.Location = New System.Drawing.Point(12, 31)
+        Me.PaletteGroupBox.Name = "PaletteGroupBox"
+        Me.PaletteGroupBox.Size = New System.Drawing.Size(201, 229)
+        Me.PaletteGroupBox.TabIndex = 5
+        Me.PaletteGroupBox.TabStop = False
+        Me.PaletteGroupBox.Text = "Palette:"
         '
         'PreviewBox
         '
@@ -93,16 +93,16 @@ Partial Class Form1
         Me.PreviewBox.TabIndex = 6
         Me.PreviewBox.TabStop = False
         '
-        'PreviewGroupBox2
+        'PreviewGroupBox
         '
-        Me.PreviewGroupBox2.Controls.Add(Me.PreviewScroller)
-        Me.PreviewGroupBox2.Controls.Add(Me.PreviewBox)
-        Me.PreviewGroupBox2.Location = New System.Drawing.Point(219, 31)
-        Me.PreviewGroupBox2.Name = "PreviewGroupBox2"
-        Me.PreviewGroupBox2.Size = New System.Drawing.Size(488, 345)
-        Me.PreviewGroupBox2.TabIndex = 10
-        Me.PreviewGroupBox2.TabStop = False
-        Me.PreviewGroupBox2.Text = "Preview:"
+        Me.PreviewGroupBox.Controls.Add(Me.PreviewScroller)
+        Me.PreviewGroupBox.Controls.Add(Me.PreviewBox)
+        Me.PreviewGroupBox.Location = New System.Drawing.Point(219, 31)
+        Me.PreviewGroupBox.Name = "PreviewGroupBox"
+        Me.PreviewGroupBox.Size = New System.Drawing.Size(488, 345)
+        Me.PreviewGroupBox.TabIndex = 10
+        Me.PreviewGroupBox.TabStop = False
+        Me.PreviewGroupBox.Text = "Preview:"
         '
         'PreviewScroller
         '
@@ -114,7 +114,7 @@ Partial Class Form1
         '
         'MainMenu
         '
-        Me.MainMenu.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.FileMenuItem, Me.HelpMenuItem2})
+        Me.MainMenu.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.FileMenuItem, Me.HelpMenuItem})
         Me.MainMenu.Location = New System.Drawing.Point(0, 0)
         Me.MainMenu.Name = "MainMenu"
         Me.MainMenu.Size = New System.Drawing.Size(714, 24)
@@ -123,7 +123,7 @@ Partial Class Form1
         '
         'FileMenuItem
         '
-        Me.FileMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.ImportBitmapMenuItem, Me.ShowPreviewMenuItem2, Me.ImportSeparator, Me.SaveAsPopTbDatMenuItem2, Me.SaveSeparator, Me.SaveDatAsMenuItem2, Me.ExitSeparator, Me.ExitMenuItem2})
+        Me.FileMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.ImportBitmapMenuItem, Me.ShowPreviewMenuItem, Me.ImportSeparator, Me.SaveAsPopTbDatMenuItem, Me.SaveSeparator, Me.SaveDatAsMenuItem, Me.ExitSeparator, Me.ExitMenuItem})
         Me.FileMenuItem.Name = "FileMenuItem"
         Me.FileMenuItem.Size = New System.Drawing.Size(35, 20)
         Me.FileMenuItem.Text = "File"
@@ -134,112 +134,112 @@ Partial Class Form1
         Me.ImportBitmapMenuItem.Size = New System.Drawing.Size(170, 22)
         Me.ImportBitmapMenuItem.Text = "Import Bitmap"
         '
-        'ShowPreviewMenuItem2
+        'ShowPreviewMenuItem
         '
-        Me.ShowPreviewMenuItem2.Name = "ShowPreviewMenuItem2"
-        Me.ShowPreviewMenuItem2.Size = New System.Drawing.Size(170, 22)
-        Me.ShowPreviewMenuItem2.Text = "Show Preview"
+        Me.ShowPreviewMenuItem.Name = "ShowPreviewMenuItem"
+        Me.ShowPreviewMenuItem.Size = New System.Drawing.Size(170, 22)
+        Me.ShowPreviewMenuItem.Text = "Show Preview"
         '
         'ImportSeparator
         '
         Me.ImportSeparator.Name = "ImportSeparator"
         Me.ImportSeparator.Size = New System.Drawing.Size(167, 6)
         '
-        'SaveAsPopTbDatMenuItem2
+        'SaveAsPopTbDatMenuItem
         '
-        Me.SaveAsPopTbDatMenuItem2.Name = "SaveAsPopTbDatMenuItem2"
-        Me.SaveAsPopTbDatMenuItem2.Size = New System.Drawing.Size(170, 22)
-        Me.SaveAsPopTbDatMenuItem2.Text = "Save as PopTB Dat"
+        Me.SaveAsPopTbDatMenuItem.Name = "SaveAsPopTbDatMenuItem"
+        Me.SaveAsPopTbDatMenuItem.Size = New System.Drawing.Size(170, 22)
+        Me.SaveAsPopTbDatMenuItem.Text = "Save as PopTB Dat"
         '
         'SaveSeparator
         '
         Me.SaveSeparator.Name = "SaveSeparator"
         Me.SaveSeparator.Size = New System.Drawing.Size(167, 6)
         '
-        'SaveDatAsMenuItem2
+        'SaveDatAsMenuItem
         '
-        Me.SaveDatAsMenuItem2.Name = "SaveDatAsMenuItem2"
-        Me.SaveDatAsMenuItem2.Size = New System.Drawing.Size(170, 22)
-        Me.SaveDatAsMenuItem2.Text = "Save Dat as ""Mursaat"""
+        Me.SaveDatAsMenuItem.Name = "SaveDatAsMenuItem"
+        Me.SaveDatAsMenuItem.Size = New System.Drawing.Size(170, 22)
+        Me.SaveDatAsMenuItem.Text = "Save Dat as ""Mursaat"""
         '
         'ExitSeparator
         '
         Me.ExitSeparator.Name = "ExitSeparator"
         Me.ExitSeparator.Size = New System.Drawing.Size(167, 6)
         '
-        'ExitMenuItem2
+        'ExitMenuItem
         '
-        Me.ExitMenuItem2.Name = "ExitMenuItem2"
-        Me.ExitMenuItem2.Size = New System.Drawing.Size(170, 22)
-        Me.ExitMenuItem2.Text = "Exit"
+        Me.ExitMenuItem.Name = "ExitMenuItem"
+        Me.ExitMenuItem.Size = New System.Drawing.Size(170, 22)
+        Me.ExitMenuItem.Text = "Exit"
         '
-        'HelpMenuItem2
+        'HelpMenuItem
         '
-        Me.HelpMenuItem2.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.HowToMenuItem2, Me.HelpSeparator, Me.AboutMenuItem2})
-        Me.HelpMenuItem2.Name = "HelpMenuItem2"
-        Me.HelpMenuItem2.Size = New System.Drawing.Size(40, 20)
-        Me.HelpMenuItem2.Text = "Help"
+        Me.HelpMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.HowToMenuItem, Me.HelpSeparator, Me.AboutMenuItem})
+        Me.HelpMenuItem.Name = "HelpMenuItem"
+        Me.HelpMenuItem.Size = New System.Drawing.Size(40, 20)
+        Me.HelpMenuItem.Text = "Help"
         '
-        'HowToMenuItem2
+        'HowToMenuItem
         '
-        Me.HowToMenuItem2.Name = "HowToMenuItem2"
-        Me.HowToMenuItem2.Size = New System.Drawing.Size(110, 22)
-        Me.HowToMenuItem2.Text = "How To"
+        Me.HowToMenuItem.Name = "HowToMenuItem"
+        Me.HowToMenuItem.Size = New System.Drawing.Size(110, 22)
+        Me.HowToMenuItem.Text = "How To"
         '
         'HelpSeparator
         '
         Me.HelpSeparator.Name = "HelpSeparator"
         Me.HelpSeparator.Size = New System.Drawing.Size(107, 6)
         '
-        'AboutMenuItem2
+        'AboutMenuItem
         '
-        Me.AboutMenuItem2.Name = "AboutMenuItem2"
-        Me.AboutMenuItem2.Size = New System.Drawing.Size(152, 22)
-        Me.AboutMenuItem2.Text = "About.."
+        Me.AboutMenuItem.Name = "AboutMenuItem"
+        Me.AboutMenuItem.Size = New System.Drawing.Size(152, 22)
+        Me.AboutMenuItem.Text = "About.."
         '
         'Form1
         '
         Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 13.0!)
         Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
         Me.ClientSize = New System.Drawing.Size(714, 388)
-        Me.Controls.Add(Me.PreviewGroupBox2)
-        Me.Controls.Add(Me.PaletteGroupBox2)
+        Me.Controls.Add(Me.PreviewGroupBox)
+        Me.Controls.Add(Me.PaletteGroupBox)
         Me.Controls.Add(Me.MainMenu)
         Me.FormBorderStyle = System.Windows.Forms.FormBorderStyle.FixedSingle
         Me.MainMenuStrip = Me.MainMenu
         Me.MaximizeBox = False
         Me.Name = "Form1"
         Me.Text = "Hackintosh Graphic Utility"
-        Me.PaletteGroupBox2.ResumeLayout(False)
+        Me.PaletteGroupBox.ResumeLayout(False)
         CType(Me.PreviewBox, System.ComponentModel.ISupportInitialize).EndInit()
-        Me.PreviewGroupBox2.ResumeLayout(False)
+        Me.PreviewGroupBox.ResumeLayout(False)
         Me.MainMenu.ResumeLayout(False)
         Me.MainMenu.PerformLayout()
         Me.ResumeLayout(False)
         Me.PerformLayout()
 
     End Sub
-    Friend WithEvents PalettePanel2 As System.Windows.Forms.Panel
+    Friend WithEvents PalettePanel As System.Windows.Forms.Panel
     Friend WithEvents LoadPalButton As System.Windows.Forms.Button
     Friend WithEvents OpenPalDialog As System.Windows.Forms.OpenFileDialog
-    Friend WithEvents PaletteGroupBox2 As System.Windows.Forms.GroupBox
+    Friend WithEvents PaletteGroupBox As System.Windows.Forms.GroupBox
     Friend WithEvents PreviewBox As System.Windows.Forms.PictureBox
     Friend WithEvents SavePalDialog As System.Windows.Forms.SaveFileDialog
-    Friend WithEvents PreviewGroupBox2 As System.Windows.Forms.GroupBox
+    Friend WithEvents PreviewGroupBox As System.Windows.Forms.GroupBox
     Friend WithEvents MainMenu As System.Windows.Forms.MenuStrip
     Friend WithEvents FileMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents ImportBitmapMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents ImportSeparator As System.Windows.Forms.ToolStripSeparator
-    Friend WithEvents SaveAsPopTbDatMenuItem2 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents SaveAsPopTbDatMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents SaveSeparator As System.Windows.Forms.ToolStripSeparator
-    Friend WithEvents HelpMenuItem2 As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents SaveDatAsMenuItem2 As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents ShowPreviewMenuItem2 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents HelpMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents SaveDatAsMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ShowPreviewMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents ExitSeparator As System.Windows.Forms.ToolStripSeparator
-    Friend WithEvents ExitMenuItem2 As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents HowToMenuItem2 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ExitMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents HowToMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents HelpSeparator As System.Windows.Forms.ToolStripSeparator
-    Friend WithEvents AboutMenuItem2 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents AboutMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents PreviewScroller As System.Windows.Forms.VScrollBar
 
 End Class

@@ -32,7 +32,7 @@ Public Class Form1
         For xx = 0 To 15
             For yy = 0 To 15
                 PalBoxes(xx, yy) = New PictureBox
-                PalBoxes(xx, yy).Parent = Me.PalettePanel2
+                PalBoxes(xx, yy).Parent = Me.PalettePanel
                 PalBoxes(xx, yy).Width = 8
                 PalBoxes(xx, yy).Height = 8
                 PalBoxes(xx, yy).Left = xx * 8
@@ -85,7 +85,7 @@ Public Class Form1
         End Select
     End Sub
 
-    Private Sub SaveDatAsMToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SaveDatAsMenuItem2.Click
+    Private Sub SaveDatAsMToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SaveDatAsMenuItem.Click
         Me.SavePalDialog.Filter = "Bitmaps (*.bmp)|*.bmp"
         Me.SavePalDialog.ShowDialog()
         If Not Me.SavePalDialog.FileName = String.Empty Then
@@ -94,7 +94,7 @@ Public Class Form1
         Me.SavePalDialog.FileName = String.Empty
     End Sub
 
-    Private Sub SaveAsPopTBDatToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SaveAsPopTbDatMenuItem2.Click
+    Private Sub SaveAsPopTBDatToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SaveAsPopTbDatMenuItem.Click
         Me.SavePalDialog.Filter = "PopTB Dat Files (*.dat)|*.dat"
         Me.SavePalDialog.ShowDialog()
         If Not Me.SavePalDialog.FileName = String.Empty Then
@@ -112,19 +112,19 @@ Public Class Form1
         Me.OpenPalDialog.FileName = String.Empty
     End Sub
 
-    Private Sub ShowPreviewToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ShowPreviewMenuItem2.Click
+    Private Sub ShowPreviewToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ShowPreviewMenuItem.Click
         AppContext.Forms.SpriteWorkshop.Visible = True
     End Sub
 
-    Private Sub ExitToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ExitMenuItem2.Click
+    Private Sub ExitToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ExitMenuItem.Click
         End
     End Sub
 
-    Private Sub AboutToolStripMenuItem1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles AboutMenuItem2.Click
+    Private Sub AboutToolStripMenuItem1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles AboutMenuItem.Click
         AppContext.Forms.AboutBox.Visible = True
     End Sub
 
-    Private Sub HowToToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles HowToMenuItem2.Click
+    Private Sub HowToToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles HowToMenuItem.Click
         AppContext.Forms.Instr.Visible = True
     End Sub
 

@@ -6,8 +6,8 @@ Public Class WorkshopTests
     <Fact>
     Public Sub MainWindowComesUpWithItsPaletteBoxes()
         Workshpfrm.Show()
-        Assert.Equal(256, Workshpfrm.PalettePanel2.Controls.Count)
-        Assert.Same(Workshpfrm.PalettePanel2, Workshpfrm.PalBoxes(15, 15).Parent)
+        Assert.Equal(256, Workshpfrm.PalettePanel.Controls.Count)
+        Assert.Same(Workshpfrm.PalettePanel, Workshpfrm.PalBoxes(15, 15).Parent)
     End Sub
 
     <Fact>
@@ -27,13 +27,13 @@ Public Class WorkshopTests
     <Fact>
     Public Sub AboutAndHowToOpenAndAboutOpensAgainAfterItIsClosed()
         Workshpfrm.Show()
-        Workshpfrm.HowToMenuItem2.PerformClick()
+        Workshpfrm.HowToMenuItem.PerformClick()
         Assert.True(AppContext.Forms.Instr.Visible)
-        Workshpfrm.AboutMenuItem2.PerformClick()
+        Workshpfrm.AboutMenuItem.PerformClick()
         Dim First As frmAbout = AppContext.Forms.AboutBox
         Assert.True(First.Visible)
         First.Close()
-        Workshpfrm.AboutMenuItem2.PerformClick()
+        Workshpfrm.AboutMenuItem.PerformClick()
         Assert.True(First.IsDisposed)
         Assert.True(AppContext.Forms.AboutBox.Visible)
     End Sub
