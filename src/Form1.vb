@@ -17,7 +17,7 @@ Public Class Form1
         End If
     End Sub
 
-    Private Sub b_LoadPalFile_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles LoadPalButton.Click
+    Private Sub LoadPalButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles LoadPalButton.Click
         OpenPalDialog.Filter = "Palette Files (*.pal)|*.pal"
         OpenPalDialog.ShowDialog()
         If Not OpenPalDialog.FileName = String.Empty Then
@@ -51,7 +51,7 @@ Public Class Form1
         AppContext.Forms.SpriteWorkshop.Visible = True
     End Sub
 
-    Private Sub V_Scroller_Scroll(ByVal sender As System.Object, ByVal e As System.Windows.Forms.ScrollEventArgs) Handles PreviewScroller.Scroll
+    Private Sub PreviewScroller_Scroll(ByVal sender As System.Object, ByVal e As System.Windows.Forms.ScrollEventArgs) Handles PreviewScroller.Scroll
         Me.PreviewBox.Top = 15 - Me.PreviewScroller.Value
     End Sub
 
@@ -60,8 +60,8 @@ Public Class Form1
 
 #Region "File Menu Strip"
 
-    Public Sub SetPreviewerSize(ByVal dps As PreviewMode)
-        Select Case dps
+    Public Sub SetPreviewerSize(ByVal Mode As PreviewMode)
+        Select Case Mode
             Case PreviewMode.Tiles1By1
                 Me.PreviewBox.Height = 717
                 Me.PreviewBox.Width = 452
@@ -85,7 +85,7 @@ Public Class Form1
         End Select
     End Sub
 
-    Private Sub SaveDatAsMToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SaveDatAsMenuItem.Click
+    Private Sub SaveDatAsMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SaveDatAsMenuItem.Click
         Me.SavePalDialog.Filter = "Bitmaps (*.bmp)|*.bmp"
         Me.SavePalDialog.ShowDialog()
         If Not Me.SavePalDialog.FileName = String.Empty Then
@@ -94,7 +94,7 @@ Public Class Form1
         Me.SavePalDialog.FileName = String.Empty
     End Sub
 
-    Private Sub SaveAsPopTBDatToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SaveAsPopTbDatMenuItem.Click
+    Private Sub SaveAsPopTbDatMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SaveAsPopTbDatMenuItem.Click
         Me.SavePalDialog.Filter = "PopTB Dat Files (*.dat)|*.dat"
         Me.SavePalDialog.ShowDialog()
         If Not Me.SavePalDialog.FileName = String.Empty Then
@@ -103,7 +103,7 @@ Public Class Form1
         Me.SavePalDialog.FileName = String.Empty
     End Sub
 
-    Private Sub ImportBitmapToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ImportBitmapMenuItem.Click
+    Private Sub ImportBitmapMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ImportBitmapMenuItem.Click
         Me.OpenPalDialog.Filter = "Bitmaps (*.bmp)|*.bmp"
         Me.OpenPalDialog.ShowDialog()
         If Not Me.OpenPalDialog.FileName = String.Empty Then
@@ -112,19 +112,19 @@ Public Class Form1
         Me.OpenPalDialog.FileName = String.Empty
     End Sub
 
-    Private Sub ShowPreviewToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ShowPreviewMenuItem.Click
+    Private Sub ShowPreviewMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ShowPreviewMenuItem.Click
         AppContext.Forms.SpriteWorkshop.Visible = True
     End Sub
 
-    Private Sub ExitToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ExitMenuItem.Click
+    Private Sub ExitMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ExitMenuItem.Click
         End
     End Sub
 
-    Private Sub AboutToolStripMenuItem1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles AboutMenuItem.Click
+    Private Sub AboutMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles AboutMenuItem.Click
         AppContext.Forms.AboutBox.Visible = True
     End Sub
 
-    Private Sub HowToToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles HowToMenuItem.Click
+    Private Sub HowToMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles HowToMenuItem.Click
         AppContext.Forms.Instr.Visible = True
     End Sub
 
