@@ -107,7 +107,7 @@ Public Class Form1
         Me.OpenPalDialog.Filter = "Bitmaps (*.bmp)|*.bmp"
         Me.OpenPalDialog.ShowDialog()
         If Not Me.OpenPalDialog.FileName = String.Empty Then
-            Previewer.Import2BPPBitmap(OpenPalDialog.FileName)
+            Previewer.ImportBitmap(OpenPalDialog.FileName)
         End If
         Me.OpenPalDialog.FileName = String.Empty
     End Sub

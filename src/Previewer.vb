@@ -10,14 +10,14 @@ Public Module Previewer
     Private WorkImage As Bitmap
 
     ''' <summary>Imports a bitmap at its own size.</summary>
-    Public Sub Import2BPPBitmap(ByVal FileName As String)
+    Public Sub ImportBitmap(ByVal FileName As String)
         Using Loaded As New Bitmap(FileName)
             ShowImage(New Bitmap(Loaded))
         End Using
     End Sub
 
     ''' <summary>Imports a bitmap scaled to the given size.</summary>
-    Public Sub ImportAs_320_X_200x(ByVal FileName As String, ByVal Width As Integer, ByVal Height As Integer)
+    Public Sub ImportBitmapAtSize(ByVal FileName As String, ByVal Width As Integer, ByVal Height As Integer)
         Using Loaded As New Bitmap(FileName)
             ShowImage(New Bitmap(Loaded, Width, Height))
         End Using

@@ -43,7 +43,7 @@ Public Class frmFormat
             ' Both text boxes must hold numbers above 0, or nothing is imported.
             If IsNumeric(WidthTextBox.Text) AndAlso IsNumeric(HeightTextBox.Text) _
                     AndAlso CInt(WidthTextBox.Text) > 0 AndAlso CInt(HeightTextBox.Text) > 0 Then
-                Previewer.ImportAs_320_X_200x(Workshpfrm.OpenPalDialog.FileName, _
+                Previewer.ImportBitmapAtSize(Workshpfrm.OpenPalDialog.FileName, _
                                     CInt(WidthTextBox.Text), _
                                     CInt(HeightTextBox.Text))
             Else

@@ -20,7 +20,7 @@ Public Class PreviewerTests
     ''' <summary>Loads the test palette, imports the test bitmap, and returns a file name to save to.</summary>
     Private Shared Function ImportTestBitmapAgainstTestPalette() As String
         PaletteTests.LoadTestPalette(4)
-        ImportTestBitmap(AddressOf Previewer.Import2BPPBitmap)
+        ImportTestBitmap(AddressOf Previewer.ImportBitmap)
         Return IO.Path.GetTempFileName()
     End Function
 
@@ -42,7 +42,7 @@ Public Class PreviewerTests
     <Fact>
     Public Sub MenuImportKeepsTheFileSizeAndFormatImportTakesTheTypedSizeAndNoneWhenBlank()
         Workshpfrm.Show()
-        ImportTestBitmap(AddressOf Previewer.Import2BPPBitmap)
+        ImportTestBitmap(AddressOf Previewer.ImportBitmap)
         Assert.Equal(New Size(2, 2), Workshpfrm.PreviewBox.BackgroundImage.Size)
         Dim Format As frmFormat = AppContext.Forms.SpriteWorkshop
         Format.WidthTextBox.Text = "5"
