@@ -1,5 +1,3 @@
-Imports System.Windows.Forms
-
 ''' <summary>
 ''' Each preset fills in the width and height, then resizes the previewer. Browse imports at
 ''' whatever size is typed.
