@@ -31,7 +31,7 @@ Partial Class Instr
         Me.HeadingLabel.AutoSize = True
         Me.HeadingLabel.Font = New System.Drawing.Font("Ubuntu Mono", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.HeadingLabel.Location = New System.Drawing.Point(61, 76)
-        Me.HeadingLabel.Name = "Label1"
+        Me.HeadingLabel.Name = "HeadingLabel"
         Me.HeadingLabel.Size = New System.Drawing.Size(87, 16)
         Me.HeadingLabel.TabIndex = 0
         Me.HeadingLabel.Text = "Instructions"
@@ -39,7 +39,7 @@ Partial Class Instr
         'BodyLabel
         '
         Me.BodyLabel.Location = New System.Drawing.Point(91, 102)
-        Me.BodyLabel.Name = "Label2"
+        Me.BodyLabel.Name = "BodyLabel"
         Me.BodyLabel.Size = New System.Drawing.Size(296, 67)
         Me.BodyLabel.TabIndex = 1
         Me.BodyLabel.Text = "Eventually this form will provide a better explaination of the program interface " & _

@@ -37,7 +37,7 @@ Partial Class frmAbout
         Me.WebsiteLabel.Font = New System.Drawing.Font("Ubuntu Mono", 8.25!, System.Drawing.FontStyle.Underline, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.WebsiteLabel.ForeColor = System.Drawing.SystemColors.Desktop
         Me.WebsiteLabel.Location = New System.Drawing.Point(267, 218)
-        Me.WebsiteLabel.Name = "Label3"
+        Me.WebsiteLabel.Name = "WebsiteLabel"
         Me.WebsiteLabel.Size = New System.Drawing.Size(176, 13)
         Me.WebsiteLabel.TabIndex = 7
         Me.WebsiteLabel.Text = "http://www.forum.example"
@@ -46,7 +46,7 @@ Partial Class frmAbout
         '
         Me.DescriptionLabel.AutoSize = True
         Me.DescriptionLabel.Location = New System.Drawing.Point(255, 55)
-        Me.DescriptionLabel.Name = "Label2"
+        Me.DescriptionLabel.Name = "DescriptionLabel"
         Me.DescriptionLabel.Size = New System.Drawing.Size(134, 52)
         Me.DescriptionLabel.TabIndex = 6
         Me.DescriptionLabel.Text = "Created by Jordan."&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"Using Resource code obt"& _
@@ -57,17 +57,17 @@ Partial Class frmAbout
         Me.TitleLabel.AutoSize = True
         Me.TitleLabel.Font = New System.Drawing.Font("Ubuntu Mono", 20.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.TitleLabel.Location = New System.Drawing.Point(170, 6)
-        Me.TitleLabel.Name = "Label1"
+        Me.TitleLabel.Name = "TitleLabel"
         Me.TitleLabel.Size = New System.Drawing.Size(260, 31)
         Me.TitleLabel.TabIndex = 5
         Me.TitleLabel.Text = "Resource Workshop"
         '
         'LogoPictureBox
         '
-        Me.LogoPictureBox.BackgroundImage = CType(resources.GetObject("PictureBox1.BackgroundImage"), System.Drawing.Image)
+        Me.LogoPictureBox.BackgroundImage = CType(resources.GetObject("LogoPictureBox.BackgroundImage"), System.Drawing.Image)
         Me.LogoPictureBox.BackgroundImageLayout = System.Windows.Forms.ImageLayout.Zoom
         Me.LogoPictureBox.Location = New System.Drawing.Point(7, 7)
-        Me.LogoPictureBox.Name = "PictureBox1"
+        Me.LogoPictureBox.Name = "LogoPictureBox"
         Me.LogoPictureBox.Size = New System.Drawing.Size(152, 225)
         Me.LogoPictureBox.TabIndex = 4
         Me.LogoPictureBox.TabStop = False

@@ -46,7 +46,7 @@ Partial Class frmFormat
         Me.FormatGroupBox.Controls.Add(Me.TerrainRadioButton)
         Me.FormatGroupBox.Controls.Add(Me.BackgroundSkyRadioButton)
         Me.FormatGroupBox.Location = New System.Drawing.Point(12, 12)
-        Me.FormatGroupBox.Name = "GroupBox1"
+        Me.FormatGroupBox.Name = "FormatGroupBox"
         Me.FormatGroupBox.Size = New System.Drawing.Size(146, 261)
         Me.FormatGroupBox.TabIndex = 5
         Me.FormatGroupBox.TabStop = False
@@ -56,7 +56,7 @@ Partial Class frmFormat
         '
         Me.FadeRadioButton.AutoSize = True
         Me.FadeRadioButton.Location = New System.Drawing.Point(13, 121)
-        Me.FadeRadioButton.Name = "RB_Fade"
+        Me.FadeRadioButton.Name = "FadeRadioButton"
         Me.FadeRadioButton.Size = New System.Drawing.Size(112, 17)
         Me.FadeRadioButton.TabIndex = 7
         Me.FadeRadioButton.Text = "Rainbow Fade"
@@ -66,7 +66,7 @@ Partial Class frmFormat
         '
         Me.DisplayRadioButton.AutoSize = True
         Me.DisplayRadioButton.Location = New System.Drawing.Point(13, 98)
-        Me.DisplayRadioButton.Name = "RB_Disp"
+        Me.DisplayRadioButton.Name = "DisplayRadioButton"
         Me.DisplayRadioButton.Size = New System.Drawing.Size(92, 17)
         Me.DisplayRadioButton.TabIndex = 6
         Me.DisplayRadioButton.Text = "Map_Viewer BG"
@@ -76,7 +76,7 @@ Partial Class frmFormat
         '
         Me.SizeLabel.AutoSize = True
         Me.SizeLabel.Location = New System.Drawing.Point(68, 231)
-        Me.SizeLabel.Name = "Label1"
+        Me.SizeLabel.Name = "SizeLabel"
         Me.SizeLabel.Size = New System.Drawing.Size(12, 13)
         Me.SizeLabel.TabIndex = 5
         Me.SizeLabel.Text = "x"
@@ -84,7 +84,7 @@ Partial Class frmFormat
         'HeightTextBox
         '
         Me.HeightTextBox.Location = New System.Drawing.Point(84, 228)
-        Me.HeightTextBox.Name = "t_height"
+        Me.HeightTextBox.Name = "HeightTextBox"
         Me.HeightTextBox.Size = New System.Drawing.Size(50, 20)
         Me.HeightTextBox.TabIndex = 4
         Me.HeightTextBox.Text = "200"
@@ -92,7 +92,7 @@ Partial Class frmFormat
         'WidthTextBox
         '
         Me.WidthTextBox.Location = New System.Drawing.Point(16, 228)
-        Me.WidthTextBox.Name = "t_width"
+        Me.WidthTextBox.Name = "WidthTextBox"
         Me.WidthTextBox.Size = New System.Drawing.Size(50, 20)
         Me.WidthTextBox.TabIndex = 3
         Me.WidthTextBox.Text = "320"
@@ -101,7 +101,7 @@ Partial Class frmFormat
         '
         Me.Bl320sRadioButton.AutoSize = True
         Me.Bl320sRadioButton.Location = New System.Drawing.Point(12, 75)
-        Me.Bl320sRadioButton.Name = "RB_BL320s"
+        Me.Bl320sRadioButton.Name = "Bl320sRadioButton"
         Me.Bl320sRadioButton.Size = New System.Drawing.Size(113, 17)
         Me.Bl320sRadioButton.TabIndex = 2
         Me.Bl320sRadioButton.Text = "Start Screen .bmp"
@@ -111,7 +111,7 @@ Partial Class frmFormat
         '
         Me.TerrainRadioButton.AutoSize = True
         Me.TerrainRadioButton.Location = New System.Drawing.Point(12, 52)
-        Me.TerrainRadioButton.Name = "RB_Terrain"
+        Me.TerrainRadioButton.Name = "TerrainRadioButton"
         Me.TerrainRadioButton.Size = New System.Drawing.Size(58, 17)
         Me.TerrainRadioButton.TabIndex = 1
         Me.TerrainRadioButton.Text = "Terrain"
@@ -122,7 +122,7 @@ Partial Class frmFormat
         Me.BackgroundSkyRadioButton.AutoSize = True
         Me.BackgroundSkyRadioButton.Checked = True
         Me.BackgroundSkyRadioButton.Location = New System.Drawing.Point(12, 29)
-        Me.BackgroundSkyRadioButton.Name = "RB_BGnSky"
+        Me.BackgroundSkyRadioButton.Name = "BackgroundSkyRadioButton"
         Me.BackgroundSkyRadioButton.Size = New System.Drawing.Size(112, 17)
         Me.BackgroundSkyRadioButton.TabIndex = 0
         Me.BackgroundSkyRadioButton.TabStop = True
@@ -132,7 +132,7 @@ Partial Class frmFormat
         'BrowseButton
         '
         Me.BrowseButton.Location = New System.Drawing.Point(95, 279)
-        Me.BrowseButton.Name = "Button1"
+        Me.BrowseButton.Name = "BrowseButton"
         Me.BrowseButton.Size = New System.Drawing.Size(63, 22)
         Me.BrowseButton.TabIndex = 6
         Me.BrowseButton.Text = "Open File"
